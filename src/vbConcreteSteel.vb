@@ -288,6 +288,7 @@ Public Class vbConcreteSteel
         txtAs_02.Text = ""
         txtAs_03.Text = ""
         txtAs_04.Text = ""
+        txtSum.Text = ""
 
         ' Both columns are cleared so focusing a row does not bring back an earlier expression or
         ' result.

@@ -113,7 +113,7 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
-    Public Sub FileNew_EmptiesRowsAndForgetsExpressions()
+    Public Sub FileNew_EmptiesRowsAndTotalAndForgetsExpressions()
         Using f As New SteelForm()
             Dim n() As TextBox = Rows(f)(0), fi() As TextBox = Rows(f)(1), area() As TextBox = Rows(f)(2)
             For i As Integer = 0 To 3
@@ -121,6 +121,7 @@ Public Class FormJobsTests
                 NEval(n(i), "2+3*4")
             Next
             f.CloseToolStripMenuItem.PerformClick()
+            Assert.Equal("", f.txtSum.Text)
             For i As Integer = 0 To 3
                 Assert.Equal("", fi(i).Text)
                 Assert.Equal("", area(i).Text)
