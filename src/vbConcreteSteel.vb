@@ -200,8 +200,10 @@ Public Class vbConcreteSteel
     End Sub
 
     Private Sub txtn_01_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtn_01.LostFocus
+        ' An edit that no key release stored, such as a paste with the mouse, is evaluated first.
         ' Replaces the expression with its result; the expression itself is kept only in stN(0,
         ' 0).
+        If txtn_01.Text <> stN(0, 0) Then txtn_01_KeyUp(sender, Nothing)
         txtn_01.Text = stN(0, 1)
     End Sub
 
@@ -223,6 +225,7 @@ Public Class vbConcreteSteel
     End Sub
 
     Private Sub txtn_02_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtn_02.LostFocus
+        If txtn_02.Text <> stN(1, 0) Then txtn_02_KeyUp(sender, Nothing)
         txtn_02.Text = stN(1, 1)
     End Sub
 
@@ -244,6 +247,7 @@ Public Class vbConcreteSteel
     End Sub
 
     Private Sub txtn_03_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtn_03.LostFocus
+        If txtn_03.Text <> stN(2, 0) Then txtn_03_KeyUp(sender, Nothing)
         txtn_03.Text = stN(2, 1)
     End Sub
 
@@ -265,6 +269,7 @@ Public Class vbConcreteSteel
     End Sub
 
     Private Sub txtn_04_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtn_04.LostFocus
+        If txtn_04.Text <> stN(3, 0) Then txtn_04_KeyUp(sender, Nothing)
         txtn_04.Text = stN(3, 1)
     End Sub
 
