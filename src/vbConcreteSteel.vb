@@ -278,7 +278,7 @@ Public Class vbConcreteSteel
         getTotalArea(txtAs_01.Text, txtAs_02.Text, txtAs_03.Text, txtAs_04.Text, txtSum.Text)
     End Sub
 
-    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         txtn_01.Text = ""
         txtn_02.Text = ""
         txtn_03.Text = ""
@@ -308,7 +308,7 @@ Public Class vbConcreteSteel
         stN(3, 1) = ""
     End Sub
 
-    Private Sub CloseToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem1.Click
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         Me.Close()
     End Sub
 

@@ -120,7 +120,7 @@ Public Class FormJobsTests
                 fi(i).Text = "12"
                 NEval(n(i), "2+3*4")
             Next
-            f.CloseToolStripMenuItem.PerformClick()
+            f.NewToolStripMenuItem.PerformClick()
             Assert.Equal("", f.txtSum.Text)
             For i As Integer = 0 To 3
                 Assert.Equal("", fi(i).Text)
@@ -137,7 +137,7 @@ Public Class FormJobsTests
     Public Sub FileClose_ClosesTheWindow()
         Dim f As New SteelForm()
         f.Show()
-        f.CloseToolStripMenuItem1.PerformClick()
+        f.CloseToolStripMenuItem.PerformClick()
         Assert.True(f.IsDisposed)
     End Sub
 
