@@ -91,7 +91,6 @@ Public Class vbConcreteSteel
             Dim op() As Char
 
             Dim i, i_val, i1, i2, i3, i4, val2, val3 As Integer
-            Dim vv, vvv As Double
             Dim j1, j2 As Integer
             Dim h1 As Integer
 
@@ -143,9 +142,7 @@ Public Class vbConcreteSteel
                     ' {10,-4,2}, then {10,-2}, sum 8.
                     For i3 = 0 To op.Length - 2
                         If op(i3) = "/" Then 'cerco la divisione e creo il sottorisultato
-                            vv = dbln(i3)
-                            vvv = dbln(i3 + 1)
-                            dbln(i3) = vv / vvv
+                            dbln(i3) = dbln(i3) / dbln(i3 + 1)
                             For val2 = i3 + 1 To dbln.Length - 2
                                 dbln(val2) = dbln(val2 + 1)
                             Next
@@ -158,9 +155,7 @@ Public Class vbConcreteSteel
 
                     For i4 = 0 To op.Length - 2
                         If op(i4) = "*" Then
-                            vv = dbln(i4)
-                            vvv = dbln(i4 + 1)
-                            dbln(i4) = vv * vvv
+                            dbln(i4) = dbln(i4) * dbln(i4 + 1)
                             For j1 = i4 + 1 To dbln.Length - 2
                                 dbln(j1) = dbln(j1 + 1)
                             Next
