@@ -90,7 +90,7 @@ Public Class vbConcreteSteel
             Dim dbln() As Double
             Dim op() As Char
 
-            Dim i, i_val, i1, i2, i3, i4, val2, val3 As Integer
+            Dim i, i_val, i1, i2, i3, i4, k1, k2 As Integer
             Dim j1, j2 As Integer
             Dim h1 As Integer
 
@@ -143,11 +143,11 @@ Public Class vbConcreteSteel
                     For i3 = 0 To op.Length - 2
                         If op(i3) = "/" Then 'cerco la divisione e creo il sottorisultato
                             dbln(i3) = dbln(i3) / dbln(i3 + 1)
-                            For val2 = i3 + 1 To dbln.Length - 2
-                                dbln(val2) = dbln(val2 + 1)
+                            For k1 = i3 + 1 To dbln.Length - 2
+                                dbln(k1) = dbln(k1 + 1)
                             Next
-                            For val3 = i3 To op.Length - 2
-                                op(val3) = op(val3 + 1)
+                            For k2 = i3 To op.Length - 2
+                                op(k2) = op(k2 + 1)
                             Next
                             i3 = i3 - 1
                         End If
