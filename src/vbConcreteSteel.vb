@@ -27,8 +27,8 @@ Public Class vbConcreteSteel
             fif = 0
         End Try
 
-        ' The diameter is divided by 10 so the area comes out in cm²: 4 bars of 12 mm give 4 * PI
-        ' * 1.2^2 / 4 = 4.524.
+        ' The diameter is divided by 10 so the area comes out in cm²: 4 bars of 12 mm give
+        ' 4 * PI * 1.2^2 / 4 = 4.524.
         As_base = nn * (System.Math.PI * ((fif / 10) ^ 2)) / 4
         st_As = As_base.ToString("F3")
 
@@ -196,8 +196,7 @@ Public Class vbConcreteSteel
 
     Private Sub txtn_01_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtn_01.LostFocus
         ' An edit that no key release stored, such as a paste with the mouse, is evaluated first.
-        ' Replaces the expression with its result; the expression itself is kept only in stN(0,
-        ' 0).
+        ' Replaces the expression with its result; the expression itself is kept only in stN(0, 0).
         If txtn_01.Text <> stN(0, 0) Then txtn_01_KeyUp(sender, Nothing)
         txtn_01.Text = stN(0, 1)
     End Sub
